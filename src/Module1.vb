@@ -1179,11 +1179,10 @@ OpenAppError:
         numsecs = iseconds Mod 60    '60 seconds per minute
 
         'convert to MMM DD,YYYY format
-        sdate = CStr(iday) & "/" & CStr(imon) & "/" & CStr(iyear)
+        sdate = VB6.Format(DateSerial(iyear, imon, iday), "MMM DD,YYYY")
 
         stime = CStr(ihours) & ":" & CStr(iminutes) & ":" & CStr(numsecs)
 
-        sdate = VB6.Format(sdate, "MMM DD,YYYY")
         ' After HH, MM means minutes in VB6 format strings.
         stime = VB6.Format(stime, "HH:MM")
 
