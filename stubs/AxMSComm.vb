@@ -29,7 +29,6 @@ Namespace Global.AxMSCommLib
 
         Private client As System.Net.Sockets.TcpClient
         Private ReadOnly received As New System.Text.StringBuilder()
-        Private context As System.Threading.SynchronizationContext
 
         Public Property OcxState As System.Windows.Forms.AxHost.State
         Public Property Settings As String
@@ -59,7 +58,6 @@ Namespace Global.AxMSCommLib
                 Dim parts() As String = target.Split(":"c)
                 Dim connection As New System.Net.Sockets.TcpClient()
                 connection.Connect(parts(0), CInt(parts(1)))
-                context = If(System.Threading.SynchronizationContext.Current, New System.Threading.SynchronizationContext())
                 client = connection
                 Dim reader As New System.Threading.Thread(Sub() Receive(connection))
                 reader.IsBackground = True
@@ -86,7 +84,8 @@ Namespace Global.AxMSCommLib
             End Get
         End Property
 
-        ' Runs on its own thread for one connection, and hands each arrival to the UI thread.
+        ' Runs on its own thread for one connection, and hands each arrival to the UI thread that
+        ' owns the control, as the real control's OnComm arrives there.
         Private Sub Receive(connection As System.Net.Sockets.TcpClient)
             Dim chunk(1023) As Byte
             Try
@@ -94,14 +93,14 @@ Namespace Global.AxMSCommLib
                     Dim count As Integer = connection.GetStream().Read(chunk, 0, chunk.Length)
                     If count <= 0 Then Exit Do
                     Dim text As String = System.Text.Encoding.GetEncoding(28591).GetString(chunk, 0, count)
-                    context.Post(Sub(state)
-                                     If client IsNot connection Then Return
-                                     SyncLock received
-                                         received.Append(text)
-                                     End SyncLock
-                                     CommEvent = MSCommLib.OnCommConstants.comEvReceive
-                                     RaiseEvent OnComm(Me, EventArgs.Empty)
-                                 End Sub, Nothing)
+                    BeginInvoke(New Action(Sub()
+                                               If client IsNot connection Then Return
+                                               SyncLock received
+                                                   received.Append(text)
+                                               End SyncLock
+                                               CommEvent = MSCommLib.OnCommConstants.comEvReceive
+                                               RaiseEvent OnComm(Me, EventArgs.Empty)
+                                           End Sub))
                 Loop
             Catch ex As Exception
                 ' The connection was closed by PortOpen = False.
