@@ -362,8 +362,8 @@ PortOpenErr:
                 StatusBar1.Items(0).Text = "SUCCESS"
                 Call ProcessSysData()
             ElseIf Mid(buffer, 1, 1) = "3" Then
-                Call ProcessPartData()
                 StatusBar1.Items(0).Text = "SUCCESS"
+                Call ProcessPartData()
             ElseIf Mid(buffer, 1, 1) = "4" Then
                 StatusBar1.Items(0).Text = "System Download successfully completed"
             ElseIf Mid(buffer, 1, 1) = "5" Then
