@@ -19,24 +19,59 @@ Friend Module Gui
         Environment.SetEnvironmentVariable("COM1", "127.0.0.1:" & standIn)
     End Sub
 
-    ' Runs body on a new STA thread, so each test gets its own default form instances.
-    Public Sub Run(body As Action)
-        Dim failure As Exception = Nothing
+    ' A unit of the test's own on COM2: it takes one connection and answers the first request
+    ' with reply, or stays silent when reply is empty.
+    Public Sub FakeUnit(reply As String)
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Environment.SetEnvironmentVariable("COM2", "127.0.0.1:" & CType(listener.LocalEndpoint, Net.IPEndPoint).Port)
         Dim t As New Thread(Sub()
-                                SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-                                Try
-                                    body()
-                                Catch ex As Exception
-                                    failure = ex
-                                Finally
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        f.Dispose()
-                                    Next
-                                End Try
-                            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
+                                Using client = listener.AcceptTcpClient()
+                                    listener.Stop()
+                                    Dim stream = client.GetStream()
+                                    Dim request(255) As Byte
+                                    stream.Read(request, 0, request.Length)
+                                    Dim bytes = Text.Encoding.GetEncoding(28591).GetBytes(reply)
+                                    stream.Write(bytes, 0, bytes.Length)
+                                    Thread.Sleep(3000)
+                                End Using
+                            End Sub) With {.IsBackground = True}
         t.Start()
-        If Not t.Join(60000) Then Throw New TimeoutException("test thread hung")
+    End Sub
+
+    ' Mono's Windows Forms keeps to one UI thread, so every test runs on this one.
+    Private ui As Control
+
+    ' Runs body on the UI thread, then closes the program's forms so that the next test gets new
+    ' default instances.
+    Public Sub Run(body As Action)
+        If ui Is Nothing Then
+            Dim ready As New ManualResetEvent(False)
+            Dim t As New Thread(Sub()
+                                    ui = New Control()
+                                    ui.CreateControl()
+                                    ready.Set()
+                                    Application.Run()
+                                End Sub) With {.IsBackground = True}
+            t.SetApartmentState(ApartmentState.STA)
+            t.Start()
+            ready.WaitOne()
+        End If
+        Dim failure As Exception = Nothing
+        Dim done = ui.BeginInvoke(New Action(Sub()
+                                                 Try
+                                                     body()
+                                                 Catch ex As Exception
+                                                     failure = ex
+                                                 Finally
+                                                     If My.Forms.Form1.MSComm1.PortOpen Then My.Forms.Form1.MSComm1.PortOpen = False
+                                                     My.Forms.FormCT1000 = Nothing
+                                                     My.Forms.FormPort = Nothing
+                                                     My.Forms.frmAbout = Nothing
+                                                     My.Forms.Form1 = Nothing
+                                                 End Try
+                                             End Sub))
+        If Not done.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("test hung")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 

@@ -11,21 +11,32 @@ Public Module Unit
 
     ' System record: the status string (char 1 "2", char 2 unused, chars 3 to 16 one digit each)
     ' and fields 1 to 12.
-    Public Status As Char() = "2010010011010011".ToCharArray()
-    Public SysFields As String() = {"", "25", "30", "10", "2", "100", "S120413", "1234", "10", "", "1", "1", "15"}
-    Public Clock As Date = New Date(2026, 12, 1, 8, 30, 0)
-    Public Password As String = DefaultPassword
-    Public Mode As String = "RUN"
+    Public Status As Char()
+    Public SysFields As String()
+    Public Clock As Date
+    Public Password As String
+    Public Mode As String
     ' Part records by part number: fields 1 to 28.
-    Public Parts As New Dictionary(Of Integer, String()) From {
-        {1, {"000", "5", "10", "8", "6", "8", "5", "2048", "2.5", "1.5", "5", "4", "1", "2", "1.5", "60", "50", "40", "70", "50", "2", "3", "10", "10", "123456", "0", "8", "2"}},
-        {2, {"110", "50", "100", "80", "60", "80", "50", "2000", "3", "2", "6", "5", "1.5", "2.5", "1", "55", "45", "35", "65", "45", "2.5", "20", "12", "20", "654321", "5", "9", "30"}}}
+    Public Parts As Dictionary(Of Integer, String())
+
+    ' The state the unit starts from.
+    Public Sub Reset()
+        Status = "2010010011010011".ToCharArray()
+        SysFields = {"", "25", "30", "10", "2", "100", "S120413", "1234", "10", "", "1", "1", "15"}
+        Clock = New Date(2026, 12, 1, 8, 30, 0)
+        Password = DefaultPassword
+        Mode = "RUN"
+        Parts = New Dictionary(Of Integer, String()) From {
+            {1, {"000", "5", "10", "8", "6", "8", "5", "2048", "2.5", "1.5", "5", "4", "1", "2", "1.5", "60", "50", "40", "70", "50", "2", "3", "10", "10", "123456", "0", "8", "2"}},
+            {2, {"110", "50", "100", "80", "60", "80", "50", "2000", "3", "2", "6", "5", "1.5", "2.5", "1", "55", "45", "35", "65", "45", "2.5", "20", "12", "20", "654321", "5", "9", "30"}}}
+    End Sub
 
     ' Where each system download item lands: a status character (1-based) or a field.
     Private ReadOnly SysItemChar As Integer() = {3, 4, 5, 6, 7, 0, 8, 0, 0, 0, 12, 0, 11, 9, 10, 0, 0, 13, 14, 0, 0, 0, 0, 0, 15, 16, 0, 0, 0, 0}
     Private ReadOnly SysItemField As Integer() = {0, 0, 0, 0, 0, 4, 0, 1, 2, 3, 0, 5, 0, 0, 0, 7, 8, 0, 0, 0, 0, 0, 0, 0, 0, 0, 10, 11, 12, 0}
 
     Sub Main(args As String())
+        Reset()
         Dim listener As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, CInt(args(0)))
         listener.Start()
         Console.WriteLine("CT1000 stand-in listening on port " & args(0))
