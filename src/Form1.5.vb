@@ -89,7 +89,7 @@ Opnerror:
         Call SaveFile(CommonDialog1Open.FileName)
         StatusBar1.Items(2).Text = CommonDialog1Open.FileName
         mnuSave.Enabled = True
-        Toolbar1.Items(2).Enabled = True
+        Toolbar1.Items(1).Enabled = True
 SaveError:
     End Sub
 
