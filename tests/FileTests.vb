@@ -115,7 +115,7 @@ Public Class FileTests
                     f.Show()
                     f.CommonDialog1Open.FileName = Path.Combine(folder, "missing.CT")
                     Dim shown = Gui.Answer(Sub() f.mnuOpen_Click(Nothing, EventArgs.Empty), DialogResult.OK, DialogResult.OK)
-                    Assert.StartsWith("Error reading file", shown.Single())
+                    Assert.StartsWith("Error reading file", shown.Last())
                     Assert.Equal("File Error", f.StatusBar1.Items(1).Text)
                 End Sub)
     End Sub

@@ -86,7 +86,7 @@ Friend Module Gui
     End Sub
 
     ' Runs action; each message box or dialog it opens is closed with the next of the answers.
-    ' Returns the texts of the message boxes.
+    ' Returns the texts of the message boxes and the titles of the dialogs.
     Public Function Answer(action As Action, ParamArray answers() As DialogResult) As List(Of String)
         Dim texts As New List(Of String)
         Dim index As Integer = 0
@@ -95,7 +95,7 @@ Friend Module Gui
                                    For Each f As Form In Application.OpenForms
                                        If f.Modal AndAlso f.Visible Then
                                            Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                           If field IsNot Nothing Then texts.Add(CStr(field.GetValue(f)))
+                                           texts.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
                                            f.DialogResult = answers(Math.Min(index, answers.Length - 1))
                                            index += 1
                                            Exit For
