@@ -14,15 +14,7 @@ Public Class FileTests
 
     ' The settings of the stand-in's first part, uploaded through the program.
     Private Shared Sub Upload()
-        Dim f = My.Forms.Form1
-        f.Show()
-        f.cmdSDUpload.PerformClick()
-        Gui.WaitFor(Function() f.StatusBar1.Items(0).Text = "SUCCESS")
-        f.cmbParts.Items.Add("01")
-        f.cmbParts.SelectedIndex = 0
-        f.SSTab1.SelectedIndex = 1
-        f.cmdPartUpload.PerformClick()
-        Gui.WaitFor(Function() f.txtCustCode.Text <> "")
+        SerialTests.PartUpload()
     End Sub
 
     Private Shared Sub Open(file As String, ParamArray answers() As DialogResult)
@@ -127,7 +119,6 @@ Public Class FileTests
         Gui.Run(Sub()
                     Upload()
                     Dim f = My.Forms.Form1
-                    f.cmbParts.Items.Add("02")
                     Dim asked = Gui.Answer(Sub() f.cmbParts.SelectedIndex = 1, answer)
                     Assert.Equal({"Do you want to keep the current values of all parameters?"}, asked)
                     Assert.Equal(custCode, f.txtCustCode.Text)

@@ -25,7 +25,7 @@ Public Class SerialTests
     End Sub
 
     ' System Upload, the part list from the unit, then Part Upload of the first part.
-    Private Shared Sub PartUpload()
+    Friend Shared Sub PartUpload()
         SystemUpload()
         Dim f = My.Forms.Form1
         My.Forms.FormCT1000.Show()
