@@ -144,7 +144,11 @@ Public Module Unit
         Dim item As Integer = CInt(Right(body, 2))
         If item > LastItem Then Return {NAK}
         If request(0) = "4"c Then
-            StoreSystemItem(item, value)
+            Try
+                StoreSystemItem(item, value)
+            Catch ex As ArgumentOutOfRangeException
+                Return {NAK} ' not a date the clock can hold
+            End Try
         Else
             Dim part As Integer = CInt(Mid(body, 8, 2))
             If Not Parts.ContainsKey(part) Then Parts(part) = Enumerable.Repeat("0", 28).ToArray()
