@@ -25,14 +25,12 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
                         pattern.Append(New String("d"c, run))
                     Case "H"c
                         pattern.Append(New String("H"c, run))
-                        afterHour = True
                     Case "M"c
                         pattern.Append(New String(If(afterHour AndAlso run <= 2, "m"c, "M"c), run))
-                        afterHour = False
                     Case Else
                         pattern.Append("'"c).Append(Style, i, run).Append("'"c)
                 End Select
-                If letter <> "H"c AndAlso Char.IsLetter(letter) AndAlso letter <> "M"c Then afterHour = False
+                If Char.IsLetter(letter) Then afterHour = (letter = "H"c)
                 i += run
             Loop
             Return value.ToString(pattern.ToString())
