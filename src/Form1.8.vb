@@ -180,6 +180,7 @@ Partial Friend Class Form1
         System.Diagnostics.Debug.Print("Changing Password!")
         ' Any error after this line goes to ErrHandler, including one raised inside SendPass.
         On Error GoTo ErrHandler
+        buffer = ""
         ' The status text shows both fields as typed, before SendPass pads them.
         StatusBar1.Items(0).Text = "Changing Password " & defpass_txt.Text & " to " & newpass_txt.Text & "."
         ' CmdCh records "P" as the command in progress.

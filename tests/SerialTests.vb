@@ -100,7 +100,7 @@ Public Class SerialTests
     End Sub
 
     <Fact>
-    Public Sub ChangePasswordSendsNewAndCurrentAndResetsOn0099()
+    Public Sub ChangePasswordSendsNewAndCurrentResetsOn0099AndReportsARefusal()
         Gui.Run(Sub()
                     Dim f = My.Forms.Form1
                     f.Show()
@@ -113,6 +113,11 @@ Public Class SerialTests
                     f.defpass_txt.Text = "99"
                     Click(f.changepass_cmd)
                     Assert.Equal("Password Changed", Status())
+                    Assert.Equal("0000", CT1000.Unit.Password)
+                    f.defpass_txt.Text = "42"
+                    f.newpass_txt.Text = "5555"
+                    Click(f.changepass_cmd)
+                    Assert.Equal("Error - NAK received from leak unit", Status())
                     Assert.Equal("0000", CT1000.Unit.Password)
                 End Sub)
     End Sub
