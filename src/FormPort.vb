@@ -5,8 +5,9 @@ Friend Class FormPort
 	Inherits System.Windows.Forms.Form
 
     Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
-        ' Hiding keeps the instance, so Activated restores the choice on the next show.
-        Me.Hide()
+        ' Ending the dialog by its result keeps the instance, so Activated restores the choice on
+        ' the next show.
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
     End Sub
 
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
@@ -28,7 +29,7 @@ Friend Class FormPort
         ' Becomes, for example, "19200,n,8,1": the chosen baud rate with no parity, 8 data bits
         ' and 1 stop bit.
         Form1.MSComm1.Settings = ComboBox1.Text & ",n,8,1"
-        Me.Hide()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub FormPort_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated

@@ -48,27 +48,54 @@ Public Class FormTests
         End Try
     End Sub
 
+    ' Opens Setup > Comm... as the user does; once the dialog shows, answer works it and ends it.
+    Private Shared Sub CommSetup(answer As Action(Of FormPort))
+        Dim failure As Exception = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim port = My.Forms.FormPort
+                                   If Not port.Visible Then Return
+                                   timer.Stop()
+                                   Try
+                                       answer(port)
+                                   Catch ex As Exception
+                                       failure = ex
+                                       port.DialogResult = DialogResult.Abort
+                                   End Try
+                               End Sub
+        timer.Start()
+        My.Forms.Form1.mnuComm.PerformClick()
+        timer.Dispose()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Assert.True(My.Forms.Form1.Enabled)
+    End Sub
+
     <Fact>
     Public Sub CommSetupPicksThePortAndBaudRateAndShowsThemAgain()
         Gui.Run(Sub()
                     My.Forms.Form1.Show()
-                    Dim port = My.Forms.FormPort
-                    port.Show()
-                    port.optComm3.Checked = True
-                    port.ComboBox1.SelectedItem = "19200"
-                    port.cmdOK.PerformClick()
+                    CommSetup(Sub(port)
+                                  port.optComm3.Checked = True
+                                  port.ComboBox1.SelectedItem = "19200"
+                                  port.cmdOK.PerformClick()
+                              End Sub)
                     Assert.Equal(3S, SelectedCommPort)
                     Assert.Equal("19200,n,8,1", My.Forms.Form1.MSComm1.Settings)
-                    port.Show()
-                    GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(port.TextBox1, {EventArgs.Empty})
-                    port.TextBox1.Text = "7"
-                    port.cmdOK.PerformClick()
+                    My.Forms.FormPort.optComm1.Checked = True
+                    CommSetup(Sub(port)
+                                  ' What a window manager's focus raises; a bare Xvfb has none.
+                                  GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(port, {EventArgs.Empty})
+                                  Assert.True(port.optComm3.Checked)
+                                  port.optComm5.Checked = True
+                                  port.cmdCancel.PerformClick()
+                              End Sub)
+                    Assert.Equal(3S, SelectedCommPort)
+                    CommSetup(Sub(port)
+                                  GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(port.TextBox1, {EventArgs.Empty})
+                                  port.TextBox1.Text = "7"
+                                  port.cmdOK.PerformClick()
+                              End Sub)
                     Assert.Equal(7S, SelectedCommPort)
-                    port.optComm1.Checked = True
-                    port.Show()
-                    port.Activate()
-                    Application.DoEvents()
-                    Assert.Equal("7", port.TextBox1.Text)
                 End Sub)
     End Sub
 
