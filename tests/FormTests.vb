@@ -6,11 +6,15 @@ Imports Xunit
 Public Class FormTests
     Private Shared ReadOnly Params As String = Path.Combine(Path.GetDirectoryName(GetType(Form1).Assembly.Location), "LKPARAMS.DAT")
 
+    ' Raises an event of a control through its protected On<event> method, as the user's input does.
+    Private Shared Sub Raise(target As Control, onEvent As String, args As EventArgs)
+        target.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {args})
+    End Sub
+
     ' Ends the scroll of a bar at value, as the user's mouse does.
     Private Shared Sub EndScroll(bar As ScrollBar, value As Integer)
-        Dim onScroll = GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         bar.Value = value
-        onScroll.Invoke(bar, {New ScrollEventArgs(ScrollEventType.EndScroll, value)})
+        Raise(bar, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, value))
     End Sub
 
     <Fact>
@@ -84,14 +88,14 @@ Public Class FormTests
                     My.Forms.FormPort.optComm1.Checked = True
                     CommSetup(Sub(port)
                                   ' What a window manager's focus raises; a bare Xvfb has none.
-                                  GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(port, {EventArgs.Empty})
+                                  Raise(port, "OnActivated", EventArgs.Empty)
                                   Assert.True(port.optComm3.Checked)
                                   port.optComm5.Checked = True
                                   port.cmdCancel.PerformClick()
                               End Sub)
                     Assert.Equal(3S, SelectedCommPort)
                     CommSetup(Sub(port)
-                                  GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(port.TextBox1, {EventArgs.Empty})
+                                  Raise(port.TextBox1, "OnClick", EventArgs.Empty)
                                   port.TextBox1.Text = "7"
                                   port.cmdOK.PerformClick()
                               End Sub)
