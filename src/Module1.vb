@@ -977,6 +977,7 @@ SaveError:
         Input(1, FILE_DATA(0))
         Input(1, FILE_DATA(1))
         Input(1, FILE_DATA(2))
+IFCDATA:
         ' This overwrites the initial flow check value already read from the system record.
         Form1.txtInitFlowChk.Text = FILE_DATA(0)
         If FILE_DATA(0) = "OFF" Then
@@ -1023,7 +1024,8 @@ CONVERTDAT:
                 FILE_DATA(0) = "OFF"
                 FILE_DATA(1) = "0"
                 FILE_DATA(2) = "0"
-                Resume Next
+                ' Past the three reads, so the question is asked once.
+                Resume IFCDATA
             Case Else
                 FileClose(fileindex)
                 MsgBox("Error reading file")
@@ -1161,6 +1163,8 @@ OpenAppError:
             If iday >= imonths(ijunk) Then
                 iday = iday - imonths(ijunk)
                 imon = imon + 1
+            Else
+                Exit For
             End If
         Next ijunk
         iday = iday + 1

@@ -18,6 +18,7 @@ Public Class RuleTests
 
     <Theory>
     <InlineData("90061", "Jan 02,2004 01:01")>
+    <InlineData("2592000", "Jan 31,2004 00:00")>
     <InlineData("36720000", "Mar 01,2005 00:00")>
     <InlineData("126230400", "Jan 01,2008 00:00")>
     <InlineData("723198600", "Dec 01,2026 08:30")>
