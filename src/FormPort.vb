@@ -21,10 +21,13 @@ Friend Class FormPort
             SelectedCommPort = 4
         ElseIf (optComm5.Checked) Then
             SelectedCommPort = 5
-        Else
-            ' No option is checked, so the typed number is used. Integer.Parse throws on empty or
-            ' non-numeric text, and CShort throws above 32767.
+        ElseIf Short.TryParse(TextBox1.Text, Nothing) Then
+            ' No option is checked, so the typed number is used.
             SelectedCommPort = CShort(Integer.Parse(TextBox1.Text))
+        Else
+            ' Empty or non-numeric text, or a number past 32767, names no port; the dialog stays.
+            MsgBox("Invalid comm port number")
+            Exit Sub
         End If
         ' Becomes, for example, "19200,n,8,1": the chosen baud rate with no parity, 8 data bits
         ' and 1 stop bit.
@@ -87,5 +90,7 @@ Friend Class FormPort
         ComboBox1.Items.Add("19200")
         ComboBox1.Items.Add("57600")
         ComboBox1.Items.Add("115200")
+        ' 9600, the rate Form1 starts the port with, until another is chosen.
+        ComboBox1.SelectedIndex = 0
     End Sub
 End Class

@@ -79,6 +79,7 @@ Public Class FormTests
         Gui.Run(Sub()
                     My.Forms.Form1.Show()
                     CommSetup(Sub(port)
+                                  Assert.Equal("9600", port.ComboBox1.Text)
                                   port.optComm3.Checked = True
                                   port.ComboBox1.SelectedItem = "19200"
                                   port.cmdOK.PerformClick()
@@ -96,6 +97,7 @@ Public Class FormTests
                     Assert.Equal(3S, SelectedCommPort)
                     CommSetup(Sub(port)
                                   Raise(port.TextBox1, "OnClick", EventArgs.Empty)
+                                  Assert.Equal({"Invalid comm port number"}, Gui.Answer(Sub() port.cmdOK.PerformClick(), DialogResult.OK))
                                   port.TextBox1.Text = "7"
                                   port.cmdOK.PerformClick()
                               End Sub)

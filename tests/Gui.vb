@@ -92,11 +92,17 @@ Friend Module Gui
         Dim index As Integer = 0
         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse()
                                        If f.Modal AndAlso f.Visible Then
                                            Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                                            texts.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
-                                           f.DialogResult = answers(Math.Min(index, answers.Length - 1))
+                                           Dim result = answers(Math.Min(index, answers.Length - 1))
+                                           ' A file dialog returns OK only through its own button.
+                                           If result = DialogResult.OK AndAlso f.AcceptButton IsNot Nothing Then
+                                               f.AcceptButton.PerformClick()
+                                           Else
+                                               f.DialogResult = result
+                                           End If
                                            index += 1
                                            Exit For
                                        End If
