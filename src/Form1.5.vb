@@ -62,7 +62,7 @@ MSCommErr:
 
     Public Sub mnuOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuOpen.Click
         On Error GoTo Opnerror
-        CommonDialog1Open.ShowDialog()
+        If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' The opened name is copied to the Save dialog so Save As defaults to it.
         CommonDialog1Save.FileName = CommonDialog1Open.FileName
         Call OpenFile(CommonDialog1Open.FileName)
@@ -83,7 +83,7 @@ Opnerror:
         On Error GoTo SaveError
         CommonDialog1Open.FileName = MakeFileName()
         CommonDialog1Save.FileName = MakeFileName()
-        CommonDialog1Save.ShowDialog()
+        If CommonDialog1Save.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         CommonDialog1Open.FileName = CommonDialog1Save.FileName
         If CommonDialog1Open.FileName = "" Then Exit Sub
         Call SaveFile(CommonDialog1Open.FileName)
@@ -95,7 +95,7 @@ SaveError:
 
     Private Sub SSTab1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SSTab1.SelectedIndexChanged
         ' Static keeps the value between calls, and the initializer runs only on the first call.
-        ' The mode query runs when the stored tab is 0.
+        ' The mode query runs when the stored tab, the one the change before selected, is 0.
         Static index As Short = SSTab1.SelectedIndex
 
         ' Mode is queried only while no customer code is entered.
@@ -105,6 +105,7 @@ SaveError:
             Case 0
                 Call FormCT1000.cmdQuery_Click(Nothing, New System.EventArgs())
             Case 1
+                index = SSTab1.SelectedIndex
                 Exit Sub
         End Select
         index = SSTab1.SelectedIndex

@@ -262,12 +262,15 @@ Partial Friend Class Form1
 
 
         'New V7.6
-        GPRelayOnHSB.Value = CType(dat(12), Integer)
-        flData = CType(dat(12), Short) / 10
-        If flData = 0 Then
-            GPRelayOnTxt.Text = "OFF"
-        Else
-            GPRelayOnTxt.Text = Trim(CType(flData, String))
+        ' Only the 14-field record carries it; in a 13-field record field 12 is the checksum.
+        If UBound(dat) = 13 Then
+            GPRelayOnHSB.Value = CType(dat(12), Integer)
+            flData = CType(dat(12), Short) / 10
+            If flData = 0 Then
+                GPRelayOnTxt.Text = "OFF"
+            Else
+                GPRelayOnTxt.Text = Trim(CType(flData, String))
+            End If
         End If
 
         ' This is reached only after the protocol and checksum checks pass, so uploads and
@@ -313,7 +316,7 @@ Partial Friend Class Form1
 
         chkSum = CheckSum(buffer)
         If chkSum <> chkSumStr Then
-            StatusBar1.Items(0).Text = "Check sum error(" & Split(buffer, ",").ToString & ")"
+            StatusBar1.Items(0).Text = "Check sum error(" & buffer.IndexOf(",") & ")"
             Exit Sub
         End If
 

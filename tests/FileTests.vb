@@ -29,11 +29,15 @@ Public Class FileTests
                     Upload()
                     Dim f = My.Forms.Form1
                     Environment.CurrentDirectory = folder
+                    f.CommonDialog1Save.InitialDirectory = folder
                     Gui.Answer(Sub() f.mnuSaveAs_Click(Nothing, EventArgs.Empty), DialogResult.OK)
                     saved = f.StatusBar1.Items(2).Text
                     Assert.Equal("CT1000_01_1234_" & Date.Now.ToString("dd") & Date.Now.ToString("MMMyy") & ".CT", Path.GetFileName(saved))
                     Assert.True(f.mnuSave.Enabled)
                     Assert.True(f.Toolbar1.Items(1).Enabled)
+                    f.txtSerial.Text = "4321"
+                    Gui.Answer(Sub() f.mnuSaveAs_Click(Nothing, EventArgs.Empty), DialogResult.Cancel)
+                    Assert.Single(Directory.GetFiles(folder))
                 End Sub)
         saved = Path.Combine(folder, Path.GetFileName(saved))
         Assert.Equal(3, File.ReadAllLines(saved).Length)
@@ -53,6 +57,9 @@ Public Class FileTests
                     Assert.Equal("V7.3", CT1000Version)
                     Assert.True(f.cmdSDDnLoad.Enabled)
                     Assert.True(f.mnuSaveAs.Enabled)
+                    f.txtSerial.Text = "4321"
+                    Assert.Equal({"Open"}, Gui.Answer(Sub() f.mnuOpen_Click(Nothing, EventArgs.Empty), DialogResult.Cancel))
+                    Assert.Equal("4321", f.txtSerial.Text)
                 End Sub)
     End Sub
 
@@ -105,7 +112,8 @@ Public Class FileTests
         Gui.Run(Sub()
                     Dim f = My.Forms.Form1
                     f.Show()
-                    f.CommonDialog1Open.FileName = Path.Combine(folder, "missing.CT")
+                    f.CommonDialog1Open.FileName = Path.Combine(folder, "bad.CT")
+                    File.WriteAllText(f.CommonDialog1Open.FileName, "x")
                     Dim shown = Gui.Answer(Sub() f.mnuOpen_Click(Nothing, EventArgs.Empty), DialogResult.OK, DialogResult.OK)
                     Assert.StartsWith("Error reading file", shown.Last())
                     Assert.Equal("File Error", f.StatusBar1.Items(1).Text)

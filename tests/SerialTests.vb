@@ -50,6 +50,11 @@ Public Class SerialTests
                     Assert.Equal("Dec 01,2026 08:30", f.txtTime.Text)
                     Assert.True(f.cmdSDDnLoad.Enabled)
                     Assert.True(f.SSTab1.TabPages(1).Enabled)
+                    ' A V7.6 record has 13 fields: field 12 is its checksum, not the GP relay delay.
+                    CT1000.Unit.SysFields = CT1000.Unit.SysFields.Take(12).ToArray()
+                    Click(f.cmdSDUpload)
+                    Assert.Equal("CT1000 V7.6", f.StatusBar1.Items(2).Text)
+                    Assert.Equal("", f.GPRelayOnTxt.Text)
                 End Sub)
     End Sub
 
@@ -135,6 +140,12 @@ Public Class SerialTests
                     ct.cmdPartNums.PerformClick()
                     Gui.WaitFor(Function() Not My.Forms.Form1.cmbParts.Items.Contains("07"))
                     Assert.Equal({"01", "02"}, My.Forms.Form1.cmbParts.Items.Cast(Of String)())
+                    ' Leaving the system tab queries the mode, from the second time on.
+                    ct.txtMode.Text = ""
+                    For Each page In {1, 0, 1}
+                        My.Forms.Form1.SSTab1.SelectedIndex = page
+                    Next
+                    Gui.WaitFor(Function() ct.txtMode.Text = "RUN")
                 End Sub)
     End Sub
 
