@@ -462,14 +462,14 @@ Partial Friend Class Form1
 		
 		'Use a maximum range of -50mV to 2005mV
 		'Max positive reading
-		MaxPosRdg = (4095S - CShort(txtFlowZero.Text)) * 2S / CDbl(txtFlowFactor.Text)
+		MaxPosRdg = (ADMAXRDG - CShort(txtFlowZero.Text)) * FLOWCONSTANT / CDbl(txtFlowFactor.Text)
 		' The positive span is the counts left above flow zero, doubled and divided by the flow
 		' factor. With flow zero 95 and factor 2.0 that is (4095 - 95) * 2 / 2 = 4000, clamped to
 		' the display maximum (999 at zero decimals).
 		If MaxPosRdg > MaxFlowRdg Then MaxPosRdg = MaxFlowRdg 
 		
 		'Max negative reading
-		MaxNegRdg = (CShort(txtFlowZero.Text) - 100S) * 2S / CDbl(txtFlowFactor.Text) 'Changed from -50
+		MaxNegRdg = (CShort(txtFlowZero.Text) - ADMINRDG) * FLOWCONSTANT / CDbl(txtFlowFactor.Text) 'Changed from -50
 		' The negative span runs from 100 counts up to flow zero, so a flow zero of 100 leaves no
 		' negative range. It uses the same display ceiling as the positive side.
 		If MaxNegRdg > MaxFlowRdg Then MaxNegRdg = MaxFlowRdg 

@@ -160,7 +160,7 @@ SaveError:
         MSComm1.PortOpen = True
         ' The part request is STX, "3", the part number and ETX, with no checksum. The reply is
         ' routed by its leading "3".
-        MSComm1.Output = Chr(2) & "3" & strPart & Chr(3)
+        MSComm1.Output = Chr(2) & CMD3 & strPart & Chr(3)
 
         Timer1.Enabled = True
         Exit Sub
@@ -181,7 +181,7 @@ PortOpenErr:
         MSComm1.CommPort = SelectedCommPort
         MSComm1.PortOpen = True
         ' The system request carries no data. Its reply starts with "2".
-        MSComm1.Output = Chr(2) & "2" & Chr(3)
+        MSComm1.Output = Chr(2) & CMD2 & Chr(3)
 
         Timer1.Enabled = True
         Exit Sub
@@ -208,7 +208,7 @@ PortOpenErr:
 
         ' Part Upload stays disabled until ContinueDnLoad passes the last item.
         cmdPartUpload.Enabled = False
-        CmdCh = "5"
+        CmdCh = CMD5
         Timer1.Enabled = True
         MSComm1.PortOpen = True
         Call ContinueDnLoad()
@@ -226,7 +226,7 @@ PortOpenErr:
         StatusBar1.Items(0).Text = ""
         Call ClearParts()
         ItemNum = 0
-        CmdCh = "4"
+        CmdCh = CMD4
         Timer1.Enabled = True
         MSComm1.PortOpen = True
         ' System Upload stays disabled until the last system item has been sent.
@@ -248,7 +248,7 @@ PortOpenErr:
         Dim ErrStr As String
 
 
-        If CmdCh = "4" Then
+        If CmdCh = CMD4 Then
             ValueStr = GetSysValue(ItemNum)
             ValueStr = Pad(ValueStr, 6)
             ' GetSysValue is called before the range check. Items 0 through MaxSysItems inclusive
@@ -257,7 +257,7 @@ PortOpenErr:
                 cmdSDUpload.Enabled = True
                 Exit Sub
             End If
-        ElseIf CmdCh = "5" Then
+        ElseIf CmdCh = CMD5 Then
             ValueStr = GetPartValue(ItemNum)
             ValueStr = Pad(ValueStr, 6)
             ' Part items 0 through MaxPartItems inclusive are sent, after which Part Upload is
@@ -359,19 +359,19 @@ PortOpenErr:
             buffer = VB.Right(buffer, Len(buffer) - start)
             ' The first payload char is the reply type. 2 is system data, 3 is part data, 4 and 5
             ' are download done, 8 is mode, and A is the parts list.
-            If Mid(buffer, 1, 1) = "2" Then
+            If Mid(buffer, 1, 1) = CMD2 Then
                 StatusBar1.Items(0).Text = "SUCCESS"
                 Call ProcessSysData()
-            ElseIf Mid(buffer, 1, 1) = "3" Then
+            ElseIf Mid(buffer, 1, 1) = CMD3 Then
                 StatusBar1.Items(0).Text = "SUCCESS"
                 Call ProcessPartData()
-            ElseIf Mid(buffer, 1, 1) = "4" Then
+            ElseIf Mid(buffer, 1, 1) = CMD4 Then
                 StatusBar1.Items(0).Text = "System Download successfully completed"
-            ElseIf Mid(buffer, 1, 1) = "5" Then
+            ElseIf Mid(buffer, 1, 1) = CMD5 Then
                 StatusBar1.Items(0).Text = "Part Download successfully completed"
-            ElseIf Mid(buffer, 1, 1) = "8" Then
+            ElseIf Mid(buffer, 1, 1) = CMD8 Then
                 FormCT1000.ProcessModeData(buffer)
-            ElseIf Mid(buffer, 1, 1) = "A" Then
+            ElseIf Mid(buffer, 1, 1) = CMD10 Then
                 FormCT1000.ProcessPartsList(buffer)
             Else
                 StatusBar1.Items(0).Text = "Check CT1000 operating mode!"

@@ -324,7 +324,7 @@ Partial Friend Class Form1
         ' the part number. For example, "307" gives part 7, compared numerically with the selected
         ' part.
         sysData = Mid(dat(0), 1, 1)
-        If sysData <> "3" Then
+        If sysData <> CMD3 Then
             StatusBar1.Items(0).Text = "ERROR - Invalid command"
             Exit Sub
         End If
@@ -386,12 +386,12 @@ Partial Friend Class Form1
 
             ' The minimum is set before scrBlkTime.Value further down, so that value is checked
             ' against this time base's minimum of 1, not the fast base's 8.
-            scrBlkTime.Minimum = 1
+            scrBlkTime.Minimum = ABSMINBLKTIME_S
 
             currTimeVal = CType(dat(22), Single)
             ' In the slow base, a fill-check delay below 1 second shows OFF with the scroll at 0.
-            If currTimeVal < 1 Then
-                scrFCDelay.Value = 0
+            If currTimeVal < MINFCDELAY_S Then
+                scrFCDelay.Value = MINFCDELAY_S - 1
                 txtFCDelay.Text = "OFF"
             Else
                 scrFCDelay.Value = CType(dat(22), Integer)
@@ -409,13 +409,13 @@ Partial Friend Class Form1
                 txtInitTime.Text = Trim(CType(CType(dat(28), Short) / 10, String))
             End If
 
-            scrBlkTime.Minimum = 8
+            scrBlkTime.Minimum = ABSMINBLKTIME_F
 
             currTimeVal = CType(dat(22), Short) / 10
             If currTimeVal < 1 Then
                 ' In the fast base, any raw value below 10 means under 1 second and is shown as
                 ' OFF. The scroll is parked at 9, which scrFCDelay_Change also treats as OFF.
-                scrFCDelay.Value = 9
+                scrFCDelay.Value = MINFCDELAY_F - 1
                 txtFCDelay.Text = "OFF"
             Else
                 scrFCDelay.Value = CType(dat(22), Integer)
@@ -540,7 +540,7 @@ Partial Friend Class Form1
 			' this text.
 			txtTimeBase.Text = "0.1 SEC"
 			
-			scrBlkTime.Minimum = 8
+			scrBlkTime.Minimum = ABSMINBLKTIME_F
 			
 			scrCompTime_Change(scrCompTime.Value)
 			scrFillTime_Change(scrFillTime.Value)
@@ -563,7 +563,7 @@ Partial Friend Class Form1
 			
 			txtTimeBase.Text = "1 SEC"
 			
-			scrBlkTime.Minimum = 1
+			scrBlkTime.Minimum = ABSMINBLKTIME_S
 			
 			scrCompTime_Change(scrCompTime.Value)
 			scrFillTime_Change(scrFillTime.Value)
@@ -615,13 +615,13 @@ Partial Friend Class Form1
 	''' </summary>
 	Private Sub scrFCDelay_Change(ByVal newScrollValue As Integer)
 		If txtTimeBase.Text = "1 SEC" Then
-			If CType(newScrollValue, Short) < 1 Then
+			If newScrollValue < MINFCDELAY_S Then
 				txtFCDelay.Text = "OFF"
 			Else
 				txtFCDelay.Text = CType(newScrollValue, String)
 			End If
 		Else
-			If CType(newScrollValue, Short) < 10 Then
+			If newScrollValue < MINFCDELAY_F Then
 				txtFCDelay.Text = "OFF"
 			Else
 				txtFCDelay.Text = CType(newScrollValue / 10, String)

@@ -184,7 +184,7 @@ Partial Friend Class Form1
         ' The status text shows both fields as typed, before SendPass pads them.
         StatusBar1.Items(0).Text = "Changing Password " & defpass_txt.Text & " to " & newpass_txt.Text & "."
         ' CmdCh records "P" as the command in progress.
-        CmdCh = "P"
+        CmdCh = CMD11
         Timer1.Enabled = True
         MSComm1.PortOpen = True
         cmdSDUpload.Enabled = False
@@ -254,7 +254,7 @@ ErrHandler:
 		    ' The frame is STX, "P", the new password, the default password, then ETX. New 1234
 		    ' with default 42 gives STX "P12340042" ETX. Both fields are four digits only because
 		    ' of the padding above.
-		    pass_string = Chr(2) & "P" & newpass_txt.Text & defpass_txt.Text & Chr(3)
+		    pass_string = Chr(2) & CMD11 & newpass_txt.Text & defpass_txt.Text & Chr(3)
         End If
 
  	    ' passflag is raised before the frame is written to the port.
