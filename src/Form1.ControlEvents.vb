@@ -552,116 +552,102 @@ Partial Friend Class Form1
 	End Sub
 	
 	Private Sub scrFCDelay_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrFCDelay.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			' Text boxes follow a scrollbar only when a scroll ends. Dragging shows nothing until
 			' release, and setting Value in code does not reach the _Change routines.
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrFCDelay_Change(newValue)
+				scrFCDelay_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrCompTime_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrCompTime.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrCompTime_Change(newValue)
+				scrCompTime_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrFillTime_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrFillTime.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrFillTime_Change(newValue)
+				scrFillTime_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrInitTime_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrInitTime.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrInitTime_Change(newValue)
+				scrInitTime_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrInitLimit_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrInitLimit.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrInitLimit_Change(newValue)
+				scrInitLimit_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrReadTime_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrReadTime.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrReadTime_Change(newValue)
+				scrReadTime_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrStabTime_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrStabTime.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrStabTime_Change(newValue)
+				scrStabTime_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrBlkTime_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrBlkTime.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrBlkTime_Change(newValue)
+				scrBlkTime_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrCCTime_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrCCTime.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrCCTime_Change(newValue)
+				scrCCTime_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrCompNeg_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrCompNeg.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrCompNeg_Change(newValue)
+				scrCompNeg_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrCompPos_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrCompPos.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrCompPos_Change(newValue)
+				scrCompPos_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrCalLeak_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrCalLeak.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrCalLeak_Change(newValue)
+				scrCalLeak_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrLeakLimit_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrLeakLimit.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrLeakLimit_Change(newValue)
+				scrLeakLimit_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub scrNegLimit_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrNegLimit.Scroll
-		Dim newValue As Integer = eventArgs.NewValue
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				scrNegLimit_Change(newValue)
+				scrNegLimit_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	

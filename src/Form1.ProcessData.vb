@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class Form1
 	Inherits System.Windows.Forms.Form
 

@@ -1,177 +1,133 @@
 Option Strict Off
 Option Explicit On
-Imports Microsoft.VisualBasic.FileIO
-Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class Form1
 	Inherits System.Windows.Forms.Form
 	
 	Private Sub scrSlopeLimit_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrSlopeLimit.Scroll
-		Dim eventType As Short = eventArgs.Type
-		
 		' The handler acts only on EndScroll, so dragging the thumb calls the change routine once,
 		' with the final position, instead of once per step. The other scr..._Scroll handlers
 		' below follow the same rule.
-		If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+		If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
 			Call scrSlopeLimit_Change(eventArgs.NewValue)
 		End If
 	End Sub
 
     Private Sub scrFlowFactor_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrFlowFactor.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrFlowFactor_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrFlowZero_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrFlowZero.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrFlowZero_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrPresHiLim_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrPresHiLim.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrPresHiLim_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrPresLowLim_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrPresLowLim.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrPresLowLim_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrBlkPres_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrBlkPres.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrBlkPres_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrCCPres_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrCCPres.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrCCPres_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrFFPres_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrFFPres.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrFFPres_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrTempFactor_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrTempFactor.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrTempFactor_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrGrossLimit_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrGrossLimit.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrGrossLimit_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrPresDecay_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrPresDecay.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrPresDecay_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrCalOffset_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrCalOffset.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrCalOffset_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrGPRDelay_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrGPRDelay.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrGPRDelay_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrDrnVlvDelay_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrDrnVlvDelay.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrDrnVlvDelay_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrLCDDelay_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrLCDDelay.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrLCDDelay_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrRS232_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrRS232.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrRS232_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrSysZero_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrSysZero.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrSysZero_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrFlowNumDecimals_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrFlowNumDecimals.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrFlowNumDecimals_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrPresNumDecimals_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrPresNumDecimals.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrPresNumDecimals_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrSerial_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrSerial.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrSerial_Change(eventArgs.NewValue)
         End If
     End Sub
 
     Private Sub scrNumLeakRdgs_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrNumLeakRdgs.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrNumLeakRdgs_Change(eventArgs.NewValue)
         End If
     End Sub
@@ -264,9 +220,7 @@ ErrHandler:
 	End Sub
 	
     Private Sub scrBaud_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles scrBaud.Scroll
-        Dim eventType As Short = eventArgs.Type
-
-        If eventType = System.Windows.Forms.ScrollEventType.EndScroll Then
+        If eventArgs.Type = System.Windows.Forms.ScrollEventType.EndScroll Then
             Call scrBaud_Change(eventArgs.NewValue)
         End If
     End Sub

@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 Friend Class FormPort
 	Inherits System.Windows.Forms.Form
 
@@ -51,7 +50,7 @@ Friend Class FormPort
             SelectedCommPort = 1
         Else
             ' Ports above 5 have no option, so they are shown in the text box instead.
-            TextBox1.Text = CStr(CInt(SelectedCommPort))
+            TextBox1.Text = CStr(SelectedCommPort)
         End If
     End Sub
 

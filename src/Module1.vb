@@ -845,8 +845,8 @@ SaveError:
         Input(1, FILE_DATA(28))
         ' The part number is padded to two digits, for example "5" to "05", both in the list and
         ' in the combo text.
-        Add2Combo(Pad(FILE_DATA(0), CShort(2)))
-        Form1.cmbParts.Text = Pad(FILE_DATA(0), CShort(2))
+        Add2Combo(Pad(FILE_DATA(0), 2))
+        Form1.cmbParts.Text = Pad(FILE_DATA(0), 2)
         Form1.txtTimeBase.Text = FILE_DATA(1)
         ' Time fields are in whole seconds when the time base is "1 SEC" and in tenths otherwise,
         ' so "2.5" on the fast base becomes scroll value 25.
@@ -1040,7 +1040,7 @@ CONVERTDAT:
         For i = 0 To Form1.cmbParts.Items.Count - 1
             If VB6.GetItemString(Form1.cmbParts, i) = s Then Exit Sub
         Next
-        Form1.cmbParts.Items.Add(Pad(s, CShort(2)))
+        Form1.cmbParts.Items.Add(Pad(s, 2))
     End Sub
     'Remove item form drop down combo on selected tab
     Public Sub RemFromCombo(ByRef s As String)
@@ -1048,7 +1048,7 @@ CONVERTDAT:
         ' Removes only the first exact match; a missing item leaves the list unchanged.
         For i = 0 To Form1.cmbParts.Items.Count - 1
             If VB6.GetItemString(Form1.cmbParts, i) = s Then
-                Form1.cmbParts.Items.RemoveAt(CInt(i))
+                Form1.cmbParts.Items.RemoveAt(i)
                 Exit Sub
             End If
         Next
