@@ -591,7 +591,7 @@ Module Module1
         'Open file for write access
         FileOpen(fileindex, FileName, OpenMode.Output)
         'Write out text variables
-        WriteLine(1, Form1.txtSerial.Text, Form1.txtEPS.Text, Form1.txtDrnVlv.Text, _
+        WriteLine(fileindex, Form1.txtSerial.Text, Form1.txtEPS.Text, Form1.txtDrnVlv.Text, _
         Form1.txtOpenDrn.Text, Form1.txtDrvVlvDelay.Text, Form1.txtCalProtect.Text, Form1.txtLCDDelay.Text, _
         Form1.txtAbortOP.Text, Form1.txtGPRDelay.Text, Form1.txtSysZero.Text, Form1.txtRS232.Text, Form1.txtFCDelayStat.Text, _
         Form1.txtHFFillVlv.Text, Form1.txtPresEngUnits.Text, Form1.txtPresNumDecimals.Text, Form1.txtFlowEngUnits.Text, _
@@ -599,7 +599,7 @@ Module Module1
         Form1.txtRTCPrompt.Text, Form1.txtInitFlowChk.Text, Form1.ExhaustOnFailTxt.Text, Form1.txtBaud.Text, _
         Form1.GPRelayOnTxt.Text, Form1.txtOptionCode.Text, Form1.txtTime.Text)
         'Write out parts maintenance data
-        WriteLine(1, Form1.cmbParts.Text, Form1.txtTimeBase.Text, Form1.txtCompTime.Text, _
+        WriteLine(fileindex, Form1.cmbParts.Text, Form1.txtTimeBase.Text, Form1.txtCompTime.Text, _
         Form1.txtCompPos.Text, Form1.txtCompNeg.Text, Form1.txtTempFactor.Text, Form1.txtTempComp.Text, _
         Form1.txtFillTime.Text, Form1.txtFFPres.Text, Form1.txtStabTime.Text, Form1.txtReadTime.Text, _
         Form1.txtFCDelay.Text, Form1.txtLeakLimit.Text, Form1.txtGrossLimit.Text, Form1.txtCalLeak.Text, _
@@ -613,7 +613,7 @@ Module Module1
             ' The condition holds for "V7.3", "V7.6", "V7.6.7" and for an unset CT1000Version.
             ' Only "V7.0" files therefore end after the part record, and OpenFile treats such
             ' files as the older layout.
-            WriteLine(1, Form1.txtInitFlowChk.Text, Form1.txtInitLimit.Text, _
+            WriteLine(fileindex, Form1.txtInitFlowChk.Text, Form1.txtInitLimit.Text, _
             Form1.txtInitTime.Text)
         End If
         FileClose(fileindex)
@@ -649,32 +649,32 @@ SaveError:
         'Open file for read access
         FileOpen(fileindex, FileName, OpenMode.Input)
         'Get version 7.3 or later system text variables
-        Input(1, FILE_DATA(0))
-        Input(1, FILE_DATA(1))
-        Input(1, FILE_DATA(2))
-        Input(1, FILE_DATA(3))
-        Input(1, FILE_DATA(4))
-        Input(1, FILE_DATA(5))
-        Input(1, FILE_DATA(6))
-        Input(1, FILE_DATA(7))
-        Input(1, FILE_DATA(8))
-        Input(1, FILE_DATA(9))
-        Input(1, FILE_DATA(10))
-        Input(1, FILE_DATA(11))
-        Input(1, FILE_DATA(12))
-        Input(1, FILE_DATA(13))
-        Input(1, FILE_DATA(14))
-        Input(1, FILE_DATA(15))
-        Input(1, FILE_DATA(16))
-        Input(1, FILE_DATA(17))
-        Input(1, FILE_DATA(18))
-        Input(1, FILE_DATA(19))
-        Input(1, FILE_DATA(20))
-        Input(1, FILE_DATA(21))
-        Input(1, FILE_DATA(22))
-        Input(1, FILE_DATA(23))
-        Input(1, FILE_DATA(24))
-        Input(1, FILE_DATA(25))
+        Input(fileindex, FILE_DATA(0))
+        Input(fileindex, FILE_DATA(1))
+        Input(fileindex, FILE_DATA(2))
+        Input(fileindex, FILE_DATA(3))
+        Input(fileindex, FILE_DATA(4))
+        Input(fileindex, FILE_DATA(5))
+        Input(fileindex, FILE_DATA(6))
+        Input(fileindex, FILE_DATA(7))
+        Input(fileindex, FILE_DATA(8))
+        Input(fileindex, FILE_DATA(9))
+        Input(fileindex, FILE_DATA(10))
+        Input(fileindex, FILE_DATA(11))
+        Input(fileindex, FILE_DATA(12))
+        Input(fileindex, FILE_DATA(13))
+        Input(fileindex, FILE_DATA(14))
+        Input(fileindex, FILE_DATA(15))
+        Input(fileindex, FILE_DATA(16))
+        Input(fileindex, FILE_DATA(17))
+        Input(fileindex, FILE_DATA(18))
+        Input(fileindex, FILE_DATA(19))
+        Input(fileindex, FILE_DATA(20))
+        Input(fileindex, FILE_DATA(21))
+        Input(fileindex, FILE_DATA(22))
+        Input(fileindex, FILE_DATA(23))
+        Input(fileindex, FILE_DATA(24))
+        Input(fileindex, FILE_DATA(25))
         Form1.txtSerial.Text = FILE_DATA(0)
         Form1.scrSerial.Value = CInt(FILE_DATA(0))
         Form1.txtEPS.Text = FILE_DATA(1)
@@ -814,35 +814,35 @@ SaveError:
         NumFlowDP = Form1.txtFlowNumDecimals.Text
         NumPresDP = Form1.txtPresNumDecimals.Text
         'Read in parts data
-        Input(1, FILE_DATA(0))
-        Input(1, FILE_DATA(1))
-        Input(1, FILE_DATA(2))
-        Input(1, FILE_DATA(3))
-        Input(1, FILE_DATA(4))
-        Input(1, FILE_DATA(5))
-        Input(1, FILE_DATA(6))
-        Input(1, FILE_DATA(7))
-        Input(1, FILE_DATA(8))
-        Input(1, FILE_DATA(9))
-        Input(1, FILE_DATA(10))
-        Input(1, FILE_DATA(11))
-        Input(1, FILE_DATA(12))
-        Input(1, FILE_DATA(13))
-        Input(1, FILE_DATA(14))
-        Input(1, FILE_DATA(15))
-        Input(1, FILE_DATA(16))
-        Input(1, FILE_DATA(17))
-        Input(1, FILE_DATA(18))
-        Input(1, FILE_DATA(19))
-        Input(1, FILE_DATA(20))
-        Input(1, FILE_DATA(21))
-        Input(1, FILE_DATA(22))
-        Input(1, FILE_DATA(23))
-        Input(1, FILE_DATA(24))
-        Input(1, FILE_DATA(25))
-        Input(1, FILE_DATA(26))
-        Input(1, FILE_DATA(27))
-        Input(1, FILE_DATA(28))
+        Input(fileindex, FILE_DATA(0))
+        Input(fileindex, FILE_DATA(1))
+        Input(fileindex, FILE_DATA(2))
+        Input(fileindex, FILE_DATA(3))
+        Input(fileindex, FILE_DATA(4))
+        Input(fileindex, FILE_DATA(5))
+        Input(fileindex, FILE_DATA(6))
+        Input(fileindex, FILE_DATA(7))
+        Input(fileindex, FILE_DATA(8))
+        Input(fileindex, FILE_DATA(9))
+        Input(fileindex, FILE_DATA(10))
+        Input(fileindex, FILE_DATA(11))
+        Input(fileindex, FILE_DATA(12))
+        Input(fileindex, FILE_DATA(13))
+        Input(fileindex, FILE_DATA(14))
+        Input(fileindex, FILE_DATA(15))
+        Input(fileindex, FILE_DATA(16))
+        Input(fileindex, FILE_DATA(17))
+        Input(fileindex, FILE_DATA(18))
+        Input(fileindex, FILE_DATA(19))
+        Input(fileindex, FILE_DATA(20))
+        Input(fileindex, FILE_DATA(21))
+        Input(fileindex, FILE_DATA(22))
+        Input(fileindex, FILE_DATA(23))
+        Input(fileindex, FILE_DATA(24))
+        Input(fileindex, FILE_DATA(25))
+        Input(fileindex, FILE_DATA(26))
+        Input(fileindex, FILE_DATA(27))
+        Input(fileindex, FILE_DATA(28))
         ' The part number is padded to two digits, for example "5" to "05", both in the list and
         ' in the combo text.
         Add2Combo(Pad(FILE_DATA(0), 2))
@@ -974,9 +974,9 @@ SaveError:
         'Presume the version 7.3 or later.
         On Error GoTo CONVERTDAT
         SetVersion("V7.3")
-        Input(1, FILE_DATA(0))
-        Input(1, FILE_DATA(1))
-        Input(1, FILE_DATA(2))
+        Input(fileindex, FILE_DATA(0))
+        Input(fileindex, FILE_DATA(1))
+        Input(fileindex, FILE_DATA(2))
 IFCDATA:
         ' This overwrites the initial flow check value already read from the system record.
         Form1.txtInitFlowChk.Text = FILE_DATA(0)
@@ -1067,7 +1067,7 @@ CONVERTDAT:
         FileOpen(fileindex, filename, OpenMode.Output)
 
         FILE_DATA(0) = SelectedCommPort
-        WriteLine(1, FILE_DATA(0))
+        WriteLine(fileindex, FILE_DATA(0))
 
         FileClose(fileindex)
         Exit Function
@@ -1090,7 +1090,7 @@ SaveAppError:
 
         'Open file for read access
         FileOpen(fileindex, filename, OpenMode.Input)
-        Input(1, FILE_DATA(0))
+        Input(fileindex, FILE_DATA(0))
         FileClose(fileindex)
         SelectedCommPort = FILE_DATA(0)
         Exit Function
