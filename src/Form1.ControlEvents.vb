@@ -160,9 +160,9 @@ Partial Friend Class Form1
 	Private Sub scrDrnVlvDelay_Change(ByVal newScrollValue As Integer)
 		
         If CShort(newScrollValue) = 0 Then
-            txtDrvVlvDelay.Text = "OFF"
+            txtDrnVlvDelay.Text = "OFF"
         Else
-            txtDrvVlvDelay.Text = CStr(newScrollValue / 10)
+            txtDrnVlvDelay.Text = CStr(newScrollValue / 10)
         End If
     End Sub
 	

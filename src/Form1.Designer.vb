@@ -60,7 +60,7 @@ Partial Class Form1
 	Public WithEvents optFVClosed As System.Windows.Forms.RadioButton
 	Public WithEvents Frame18 As System.Windows.Forms.GroupBox
 	Public WithEvents scrDrnVlvDelay As System.Windows.Forms.HScrollBar
-	Public WithEvents txtDrvVlvDelay As System.Windows.Forms.TextBox
+	Public WithEvents txtDrnVlvDelay As System.Windows.Forms.TextBox
 	Public WithEvents Frame6 As System.Windows.Forms.GroupBox
 	Public WithEvents optAOOn As System.Windows.Forms.RadioButton
 	Public WithEvents txtAbortOP As System.Windows.Forms.TextBox

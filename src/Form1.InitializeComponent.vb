@@ -81,7 +81,7 @@ Partial Friend Class Form1
         Me.optFVClosed = New System.Windows.Forms.RadioButton
         Me.Frame6 = New System.Windows.Forms.GroupBox
         Me.scrDrnVlvDelay = New System.Windows.Forms.HScrollBar
-        Me.txtDrvVlvDelay = New System.Windows.Forms.TextBox
+        Me.txtDrnVlvDelay = New System.Windows.Forms.TextBox
         Me.Frame20 = New System.Windows.Forms.GroupBox
         Me.optAOOn = New System.Windows.Forms.RadioButton
         Me.txtAbortOP = New System.Windows.Forms.TextBox

@@ -170,7 +170,7 @@ Partial Friend Class Form1
 		'
 		Frame6.BackColor = System.Drawing.SystemColors.Control
 		Frame6.Controls.Add(scrDrnVlvDelay)
-		Frame6.Controls.Add(txtDrvVlvDelay)
+		Frame6.Controls.Add(txtDrnVlvDelay)
 		Frame6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Frame6.ForeColor = System.Drawing.SystemColors.ControlText
 		Me.Frame6.Location = New System.Drawing.Point(8, 304)
@@ -192,20 +192,20 @@ Partial Friend Class Form1
 		Me.scrDrnVlvDelay.TabIndex = 107
 		Me.scrDrnVlvDelay.TabStop = True
 		'
-		'txtDrvVlvDelay
+		'txtDrnVlvDelay
 		'
-		txtDrvVlvDelay.AcceptsReturn = True
-		txtDrvVlvDelay.BackColor = System.Drawing.SystemColors.Window
-		txtDrvVlvDelay.Cursor = System.Windows.Forms.Cursors.IBeam
-		txtDrvVlvDelay.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		txtDrvVlvDelay.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtDrvVlvDelay.Location = New System.Drawing.Point(8, 16)
-		Me.txtDrvVlvDelay.MaxLength = 0
-		Me.txtDrvVlvDelay.Name = "txtDrvVlvDelay"
-		Me.txtDrvVlvDelay.ReadOnly = True
-		Me.txtDrvVlvDelay.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.txtDrvVlvDelay.Size = New System.Drawing.Size(73, 20)
-		Me.txtDrvVlvDelay.TabIndex = 106
+		txtDrnVlvDelay.AcceptsReturn = True
+		txtDrnVlvDelay.BackColor = System.Drawing.SystemColors.Window
+		txtDrnVlvDelay.Cursor = System.Windows.Forms.Cursors.IBeam
+		txtDrnVlvDelay.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		txtDrnVlvDelay.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.txtDrnVlvDelay.Location = New System.Drawing.Point(8, 16)
+		Me.txtDrnVlvDelay.MaxLength = 0
+		Me.txtDrnVlvDelay.Name = "txtDrnVlvDelay"
+		Me.txtDrnVlvDelay.ReadOnly = True
+		Me.txtDrnVlvDelay.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.txtDrnVlvDelay.Size = New System.Drawing.Size(73, 20)
+		Me.txtDrnVlvDelay.TabIndex = 106
 		'
 		'Frame20
 		'

@@ -198,9 +198,9 @@ Partial Friend Class Form1
         scrDrnVlvDelay.Value = CType(dat(1), Integer)
         flData = CType(dat(1), Short) / 10
         If flData = 0 Then
-            txtDrvVlvDelay.Text = "OFF"
+            txtDrnVlvDelay.Text = "OFF"
         Else
-            txtDrvVlvDelay.Text = Trim(CType(flData, String))
+            txtDrnVlvDelay.Text = Trim(CType(flData, String))
         End If
 
         scrLCDDelay.Value = CType(dat(2), Integer)

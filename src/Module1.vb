@@ -97,7 +97,7 @@ Module Module1
         Form1.txtEPS.Text = ""
         Form1.txtDrnVlv.Text = ""
         Form1.txtOpenDrn.Text = ""
-        Form1.txtDrvVlvDelay.Text = ""
+        Form1.txtDrnVlvDelay.Text = ""
         Form1.txtCalProtect.Text = ""
         Form1.txtAbortOP.Text = ""
         Form1.txtGPRDelay.Text = ""
@@ -213,10 +213,10 @@ Module Module1
                     GetSysValue = "00001"
                 End If
             Case 7  'Drain Vlv Delay
-                If Form1.txtDrvVlvDelay.Text = "OFF" Then
+                If Form1.txtDrnVlvDelay.Text = "OFF" Then
                     GetSysValue = "00000"
                 Else
-                    GetSysValue = CStr(CSng(Form1.txtDrvVlvDelay.Text) * 10)
+                    GetSysValue = CStr(CSng(Form1.txtDrnVlvDelay.Text) * 10)
                 End If
             Case 8  'LCD Delay
                 If Form1.txtLCDDelay.Text = "OFF" Then
@@ -592,7 +592,7 @@ Module Module1
         FileOpen(fileindex, FileName, OpenMode.Output)
         'Write out text variables
         WriteLine(fileindex, Form1.txtSerial.Text, Form1.txtEPS.Text, Form1.txtDrnVlv.Text, _
-        Form1.txtOpenDrn.Text, Form1.txtDrvVlvDelay.Text, Form1.txtCalProtect.Text, Form1.txtLCDDelay.Text, _
+        Form1.txtOpenDrn.Text, Form1.txtDrnVlvDelay.Text, Form1.txtCalProtect.Text, Form1.txtLCDDelay.Text, _
         Form1.txtAbortOP.Text, Form1.txtGPRDelay.Text, Form1.txtSysZero.Text, Form1.txtRS232.Text, Form1.txtFCDelayStat.Text, _
         Form1.txtHFFillVlv.Text, Form1.txtPresEngUnits.Text, Form1.txtPresNumDecimals.Text, Form1.txtFlowEngUnits.Text, _
         Form1.txtFlowNumDecimals.Text, Form1.txtNumLeakRdgs.Text, Form1.txtErrFlash.Text, _
@@ -695,7 +695,7 @@ SaveError:
         Else
             Form1.optODYes.Checked = True
         End If
-        Form1.txtDrvVlvDelay.Text = FILE_DATA(4)
+        Form1.txtDrnVlvDelay.Text = FILE_DATA(4)
         If FILE_DATA(4) = "OFF" Then
             Form1.scrDrnVlvDelay.Value = 0
         Else

@@ -46,7 +46,7 @@ Public Class FileTests
                     f.Show()
                     Open(saved)
                     Assert.Equal("1234", f.txtSerial.Text)
-                    Assert.Equal("2.5", f.txtDrvVlvDelay.Text)
+                    Assert.Equal("2.5", f.txtDrnVlvDelay.Text)
                     Assert.Equal(25, f.scrDrnVlvDelay.Value)
                     Assert.Equal("Dec 01,2026 08:30", f.txtTime.Text)
                     Assert.Equal("01", f.cmbParts.Text)

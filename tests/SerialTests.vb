@@ -45,7 +45,7 @@ Public Class SerialTests
                     Assert.Equal("CT1000 V7.6.7 or later", f.StatusBar1.Items(2).Text)
                     Assert.Equal("1234", f.txtSerial.Text)
                     Assert.Equal("ON", f.txtEPS.Text)
-                    Assert.Equal("2.5", f.txtDrvVlvDelay.Text)
+                    Assert.Equal("2.5", f.txtDrnVlvDelay.Text)
                     Assert.Equal("STD", f.txtModel.Text)
                     Assert.Equal("Dec 01,2026 08:30", f.txtTime.Text)
                     Assert.True(f.cmdSDDnLoad.Enabled)
