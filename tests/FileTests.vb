@@ -99,7 +99,7 @@ Public Class FileTests
                     f.Show()
                     f.CommonDialog1Open.FileName = file
                     Dim asked = Gui.Answer(Sub() OpenFile(file), answer)
-                    Assert.Contains("convert the data format", asked.Distinct().Single())
+                    Assert.Contains("convert the data format", asked.Single())
                     Assert.Equal(version, CT1000Version)
                     Assert.Equal(shown, f.StatusBar1.Items(2).Text)
                     Assert.Equal("OFF", f.txtInitFlowChk.Text)
