@@ -1,6 +1,6 @@
 ' File > Exit ends the process, so ExitSavesTheCommPortAndEnds runs it in a process of its own:
 ' this program, the test assembly started on its own.
-Module ExitJob
+Module ExitProgram
     Sub Main()
         My.Forms.Form1.Show()
         SelectedCommPort = 4
