@@ -150,7 +150,7 @@ Partial Friend Class Form1
 	Private Sub scrGPRDelay_Change(ByVal newScrollValue As Integer)
 		
         ' A value of zero is shown as OFF instead of 0. Other values are tenths, so 12 shows 1.2.
-        If CShort(newScrollValue) = 0 Then
+        If newScrollValue = 0 Then
             txtGPRDelay.Text = "OFF"
         Else
             txtGPRDelay.Text = CStr(newScrollValue / 10)
@@ -159,7 +159,7 @@ Partial Friend Class Form1
 	
 	Private Sub scrDrnVlvDelay_Change(ByVal newScrollValue As Integer)
 		
-        If CShort(newScrollValue) = 0 Then
+        If newScrollValue = 0 Then
             txtDrnVlvDelay.Text = "OFF"
         Else
             txtDrnVlvDelay.Text = CStr(newScrollValue / 10)
@@ -168,7 +168,7 @@ Partial Friend Class Form1
 	
 	Private Sub scrLCDDelay_Change(ByVal newScrollValue As Integer)
 		
-        If CShort(newScrollValue) = 0 Then
+        If newScrollValue = 0 Then
             txtLCDDelay.Text = "OFF"
         Else
             txtLCDDelay.Text = CStr(newScrollValue / 10)
