@@ -22,9 +22,9 @@ MSCommErr:
     End Sub
 
     Private Sub Form1_Resize(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Resize
-        ' WindowState 0 is Normal. The form size is fixed in twips. The first panel gets 1/6 of
-        ' the width (13155 / 6 = 2192.5 twips) and the second gets 1/2.
-        If Me.WindowState = 0 Then
+        ' The form size is fixed in twips. The first panel gets 1/6 of the width (13155 / 6 =
+        ' 2192.5 twips) and the second gets 1/2.
+        If Me.WindowState = FormWindowState.Normal Then
             Me.Width = VB6.TwipsToPixelsX(13155)
             Me.Height = VB6.TwipsToPixelsY(10650)
             StatusBar1.Items(1).Width = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Me.Width) / 6)
