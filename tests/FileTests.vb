@@ -12,11 +12,6 @@ Public Class FileTests
         Directory.CreateDirectory(folder)
     End Sub
 
-    ' The settings of the stand-in's first part, uploaded through the program.
-    Private Shared Sub Upload()
-        SerialTests.PartUpload()
-    End Sub
-
     Private Shared Sub Open(file As String, ParamArray answers() As DialogResult)
         My.Forms.Form1.CommonDialog1Open.FileName = file
         Gui.Answer(Sub() My.Forms.Form1.mnuOpen_Click(Nothing, EventArgs.Empty), {DialogResult.OK}.Concat(answers).ToArray())
@@ -26,7 +21,7 @@ Public Class FileTests
     Public Sub SaveAsProposesTheNameAndOpenGivesBackEveryField()
         Dim saved As String = Nothing
         Gui.Run(Sub()
-                    Upload()
+                    SerialTests.PartUpload()
                     Dim f = My.Forms.Form1
                     Environment.CurrentDirectory = folder
                     f.CommonDialog1Save.InitialDirectory = folder
@@ -67,7 +62,7 @@ Public Class FileTests
     Private Function SavedFile() As String
         Dim file As String = Path.Combine(folder, "part.CT")
         Gui.Run(Sub()
-                    Upload()
+                    SerialTests.PartUpload()
                     SaveFile(file)
                 End Sub)
         Return file
@@ -125,7 +120,7 @@ Public Class FileTests
     <InlineData(DialogResult.No, "")>
     Public Sub ChoosingAnotherPartAsksWhetherToKeepTheValues(answer As DialogResult, custCode As String)
         Gui.Run(Sub()
-                    Upload()
+                    SerialTests.PartUpload()
                     Dim f = My.Forms.Form1
                     Dim asked = Gui.Answer(Sub() f.cmbParts.SelectedIndex = 1, answer)
                     Assert.Equal({"Do you want to keep the current values of all parameters?"}, asked)
